@@ -3,7 +3,7 @@
 
 Public Class SeqInputTests
 
-    ' frmSeqInput as frmMain opens it: inputs and clocks set before Show, so that Load builds the grid.
+    ' Inputs (as frmMain sets them) and clocks set before Show, so that Load builds the grid.
     Private Function OpenForm() As frmSeqInput
         defines.g_appPath = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         Dim frm As New frmSeqInput
