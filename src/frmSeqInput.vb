@@ -5,6 +5,9 @@ Partial Public Class frmSeqInput
     ''' </summary>
     Public modified As Boolean = True
     Const defaultPath As String = "C:\Documents and Settings\All Users\Documents"
+    ' Set once the non-numeric clock count has been reported, so that the repaint after the box
+    ' does not show it again.
+    Dim numClockWarned As Boolean = False
 
     Public Sub New()
         MyBase.New()
@@ -17,7 +20,6 @@ Partial Public Class frmSeqInput
     Private Sub frmSeqInput_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
         Dim gr As Graphics = e.Graphics
         Call DrawClock(gr)
-        gr.Dispose()
     End Sub
 
     Private Sub DrawClock(ByVal gr As Graphics)
@@ -33,12 +35,16 @@ Partial Public Class frmSeqInput
 
         If IsNumeric(txtNumClock.Text) Then
             numClock = txtNumClock.Text
+            numClockWarned = False
 
             ' Only the drawing is clamped. Above 20 draws 19 periods, and zero or less draws 12.
             If numClock > 20 Then numClock = 19
             If numClock <= 0 Then numClock = 12
         Else
-            MsgBox("You must enter a numeric number for the number of clocks.")
+            If Not numClockWarned Then
+                numClockWarned = True
+                MsgBox("You must enter a numeric number for the number of clocks.")
+            End If
             Exit Sub
         End If
 
