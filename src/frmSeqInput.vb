@@ -174,45 +174,45 @@ Partial Public Class frmSeqInput
         Dim strValues(,) As String
         ' Overwrites sequence.txt with the clock count, the input names, "r" or "f", then one
         ' comma-separated line of cell values per input.
-        Dim sw As New IO.StreamWriter(defines.g_appPath & "\sequence.txt")
+        Using sw As New IO.StreamWriter(defines.g_appPath & "\sequence.txt")
 
-        sw.WriteLine(txtNumClock.Text)
-        sw.WriteLine(txtInputs.Text)
-        If rdoRising.Checked = True Then
-            sw.WriteLine("r")
-        Else
-            sw.WriteLine("f")
-        End If
-
-        strLine = Split(txtInputs.Text, ",")
-        maxY = UBound(strLine) + 1
-        x = txtNumClock.Text
-
-        ' Rows follow the input names and columns follow the clock count, matching the grid built
-        ' on load.
-        ReDim strValues(maxY - 1, x - 1)
-        For Each c In Me.Controls
-            If c.GetType Is GetType(Label) Then
-                ' Only numeric labels are grid cells. The designer labels hold other text and are
-                ' skipped.
-                If IsNumeric(c.Text) Then
-                    strLine = Split(c.Name, "_")
-                    i = strLine(0)
-                    j = strLine(1)
-                    strValues(i, j) = c.Text
-                End If
+            sw.WriteLine(txtNumClock.Text)
+            sw.WriteLine(txtInputs.Text)
+            If rdoRising.Checked = True Then
+                sw.WriteLine("r")
+            Else
+                sw.WriteLine("f")
             End If
-        Next
 
-        For i = 0 To maxY - 1
-            strOut = ""
-            For j = 0 To x - 1
-                strOut = strOut & strValues(i, j) & ","
-            Next j
-            strOut = strOut.Remove(strOut.Length - 1, 1)
-            sw.WriteLine(strOut)
-        Next i
-        sw.Close()
+            strLine = Split(txtInputs.Text, ",")
+            maxY = UBound(strLine) + 1
+            x = txtNumClock.Text
+
+            ' Rows follow the input names and columns follow the clock count as they are now; cells of
+            ' the grid built on load that fall outside them are left out.
+            ReDim strValues(maxY - 1, x - 1)
+            For Each c In Me.Controls
+                If c.GetType Is GetType(Label) Then
+                    ' Only numeric labels are grid cells. The designer labels hold other text and are
+                    ' skipped.
+                    If IsNumeric(c.Text) Then
+                        strLine = Split(c.Name, "_")
+                        i = strLine(0)
+                        j = strLine(1)
+                        If i < maxY And j < x Then strValues(i, j) = c.Text
+                    End If
+                End If
+            Next
+
+            For i = 0 To maxY - 1
+                strOut = ""
+                For j = 0 To x - 1
+                    strOut = strOut & strValues(i, j) & ","
+                Next j
+                If x > 0 Then strOut = strOut.Remove(strOut.Length - 1, 1)
+                sw.WriteLine(strOut)
+            Next i
+        End Using
     End Sub
 
     Private Sub frmSeqInput_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing

@@ -29,6 +29,14 @@ Public Class SeqInputTests
     End Sub
 
     <Fact>
+    Public Sub SavesOnlyCellsWithinInputsAndClocksChangedAfterLoad()
+        Dim frm = OpenForm()
+        frm.txtInputs.Text = "A"
+        frm.txtNumClock.Text = "2"
+        Assert.Equal(New String() {"2", "A", "r", "1,1"}, Save(frm))
+    End Sub
+
+    <Fact>
     Public Sub SavesFallingEdge()
         Dim frm = OpenForm()
         frm.rdoFalling.Checked = True
