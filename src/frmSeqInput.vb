@@ -18,8 +18,7 @@ Partial Public Class frmSeqInput
     End Sub
 
     Private Sub frmSeqInput_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
-        Dim gr As Graphics = e.Graphics
-        Call DrawClock(gr)
+        Call DrawClock(e.Graphics)
     End Sub
 
     Private Sub DrawClock(ByVal gr As Graphics)
@@ -81,7 +80,6 @@ Partial Public Class frmSeqInput
 
     Private Sub drawLblInputs()
         Dim x, y As Integer
-        Dim y1 As Integer = 130
         Dim y2 As Integer = 150
         Dim x1 As Integer = 80
         Dim strLBL() As String
