@@ -12,7 +12,7 @@ Public Class frmInputTable
     Private Sub mnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnSave.Click
 
         Dim labels As New ArrayList
-        Dim cmboTxt As New ArrayList
+        Dim headers As New ArrayList
         Dim ctrl As Control
 
         For Each ctrl In Me.Controls
@@ -24,16 +24,16 @@ Public Class frmInputTable
                     ' back below.
                     labels.Add(ctrl.Name + "=" + ctrl.Text)
                 Else
-                    cmboTxt.Add(ctrl.Text)
+                    headers.Add(ctrl.Text)
                 End If
             End If
         Next
 
         'make a new string to store the input table string
-        Dim firstLine As Integer = cmboTxt.Count
+        Dim numCols As Integer = headers.Count
         ' Assumes every row is full, e.g. 12 cells under 4 headers give 3 rows.
-        Dim lineNumber As Integer = labels.Count / firstLine
-        Dim myInputTb(lineNumber - 1, firstLine - 1) As String
+        Dim numRows As Integer = labels.Count / numCols
+        Dim myInputTb(numRows - 1, numCols - 1) As String
         Dim i, j, row, col As Integer
         Dim str As String
         Dim parts() As String
@@ -51,16 +51,16 @@ Public Class frmInputTable
         Dim writer As New StreamWriter(defines.g_appPath + "\inputTable.txt")
         str = ""
         ' Headers are written in reverse of their order in Me.Controls.
-        For j = firstLine - 1 To 0 Step -1
-            str += cmboTxt(j) + ","
+        For j = numCols - 1 To 0 Step -1
+            str += headers(j) + ","
         Next
         ' Drops the trailing comma.
         str = str.Remove(str.Length - 1, 1)
         str += vbCrLf
         writer.Write(str)
-        For i = 0 To lineNumber - 1
+        For i = 0 To numRows - 1
             str = ""
-            For j = 0 To firstLine - 1
+            For j = 0 To numCols - 1
                 str = str + myInputTb(i, j) + ","
             Next
             str = str.Remove(str.Length - 1, 1)
