@@ -84,7 +84,6 @@ Public Class frmInputTable
         If forceExit = False Then
             If MsgBox("Do you want to save the table before exit?", MsgBoxStyle.YesNo, "LogiScan Save") = MsgBoxResult.Yes Then
                 mnSave_Click(sender, e)
-            Else
             End If
         End If
     End Sub
